@@ -10,8 +10,9 @@ Partial Public Class Form1
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' The test is an exact string comparison on the raw Text, not a numeric parse. Only the
         ' plain spellings "0" through "255" have an entry. Input such as " 7", "07", "+7", "7.0",
-        ' "256" or an empty box matches none of them. In that case TextBox2 is not written at all
-        ' and keeps whatever text it held before the click.
+        ' "256" or an empty box matches none of them. TextBox2 is cleared first, so in that case it
+        ' is left empty and shows no result from an earlier click.
+        TextBox2.Text = ""
         If TextBox1.Text = "0" Then
             ' Every literal has the same nine-character shape: the high four bits, one space, then
             ' the low four bits. Leading zeros are always kept, so the width does not depend on
@@ -829,7 +830,7 @@ Partial Public Class Form1
             TextBox2.Text = "1111 1110"
         End If
         ' 255 = 128+64+32+16+8+4+2+1 is the last key and has all eight bits set. No entry exists
-        ' past it, so 256 or anything larger leaves TextBox2 unchanged.
+        ' past it, so 256 or anything larger leaves TextBox2 empty.
         If TextBox1.Text = "255" Then
             TextBox2.Text = "1111 1111"
         End If
@@ -839,6 +840,7 @@ Partial Public Class Form1
         ' table matched, so an unmatched entry in TextBox1 never stops TextBox3 from converting. A
         ' change to the output format has to be made in all four tables, or the pairs will show
         ' different layouts.
+        TextBox4.Text = ""
         If TextBox3.Text = "0" Then
             TextBox4.Text = "0000 0000"
         End If
@@ -1617,14 +1619,15 @@ Partial Public Class Form1
             TextBox4.Text = "1111 1110"
         End If
         ' End of the TextBox3 table. Values above 255 and any non-numeric text leave TextBox4
-        ' unchanged.
+        ' empty.
         If TextBox3.Text = "255" Then
             TextBox4.Text = "1111 1111"
         End If
 
         ' Third pair: TextBox5 is read and TextBox6 is written. It is independent of the other
-        ' tables. When none of its keys match, TextBox6 keeps its previous text while the other
-        ' outputs may update, so the four output boxes can show results from different clicks.
+        ' tables. When none of its keys match, TextBox6 is left empty while the other outputs may
+        ' update, so no output box shows a result from an earlier click.
+        TextBox6.Text = ""
         If TextBox5.Text = "0" Then
             TextBox6.Text = "0000 0000"
         End If
@@ -2398,14 +2401,14 @@ Partial Public Class Form1
         If TextBox5.Text = "254" Then
             TextBox6.Text = "1111 1110"
         End If
-        ' Last key for TextBox5. Anything the table does not list leaves TextBox6 as it was.
+        ' Last key for TextBox5. Anything the table does not list leaves TextBox6 empty.
         If TextBox5.Text = "255" Then
             TextBox6.Text = "1111 1111"
         End If
 
-        ' Fourth and last pair: TextBox7 is read and TextBox8 is written. The handler ends after
-        ' this table without clearing anything, so an output whose input matched no key still
-        ' shows its earlier result.
+        ' Fourth and last pair: TextBox7 is read and TextBox8 is written. Like the other outputs,
+        ' TextBox8 is cleared first, so when its input matches no key it is left empty.
+        TextBox8.Text = ""
         If TextBox7.Text = "0" Then
             TextBox8.Text = "0000 0000"
         End If
@@ -3181,7 +3184,7 @@ Partial Public Class Form1
             TextBox8.Text = "1111 1110"
         End If
         ' Final entry of the final table. After this comparison the handler returns, and any of
-        ' the four outputs whose input matched nothing keeps its earlier text.
+        ' the four outputs whose input matched nothing is left empty.
         If TextBox7.Text = "255" Then
             TextBox8.Text = "1111 1111"
         End If

@@ -24,14 +24,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub UnmatchedInputKeepsItsOutputWhileAnotherPairConverts()
+    Public Sub UnmatchedInputClearsItsOutputWhileAnotherPairConverts()
         Using form As New Form1()
             form.Show()
             Box(form, "TextBox2").Text = "earlier"
             Box(form, "TextBox1").Text = "256"
             Box(form, "TextBox3").Text = "7"
             ClickButton1(form)
-            Assert.Equal("earlier", Box(form, "TextBox2").Text)
+            Assert.Equal("", Box(form, "TextBox2").Text)
             Assert.Equal("0000 0111", Box(form, "TextBox4").Text)
         End Using
     End Sub
